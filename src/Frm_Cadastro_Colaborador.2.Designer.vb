@@ -1,0 +1,51 @@
+Partial Class Frm_Cadastro_Colaborador
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Tsp_Barra_Opcoes As System.Windows.Forms.ToolStrip
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Novo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Salvar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Excluir As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Localizar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Primeiro As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Anterior As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Proximo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Ultimo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Fechar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Sts_Barra_Situacao As System.Windows.Forms.StatusStrip
+    Friend WithEvents Sts_Barra_Situacao_Tssl_Data_Cadastro As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Sts_Barra_Situacao_Tssl_Ultima_Movimentacao As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Sts_Barra_Situacao_Tssl_Usuario_Data As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Gbx_Dados As System.Windows.Forms.GroupBox
+    Friend WithEvents Chk_Ativo As System.Windows.Forms.CheckBox
+    Friend WithEvents Txt_Descricao As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Descricao As System.Windows.Forms.Label
+    Friend WithEvents Txt_Sigla As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Sigla As System.Windows.Forms.Label
+    Friend WithEvents Txt_Id As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Id As System.Windows.Forms.Label
+    Friend WithEvents Pbx_Imagem_Colaborador As System.Windows.Forms.PictureBox
+    Friend WithEvents Lbl_Cpf As System.Windows.Forms.Label
+    Friend WithEvents Txt_Rg As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Rg As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Telefone As System.Windows.Forms.Label
+    Friend WithEvents Txt_Email As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Email As System.Windows.Forms.Label
+    Friend WithEvents Txt_Celular As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Celular As System.Windows.Forms.Label
+    Friend WithEvents Txt_Telefone As System.Windows.Forms.TextBox
+    Friend WithEvents Ttp_TextoAjuda As System.Windows.Forms.ToolTip
+    Friend WithEvents Btn_Reg_Ult_Setor As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Pri_Setor As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Setor As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ant_Setor As System.Windows.Forms.Button
+    Friend WithEvents Btn_Cadastro_Setor As System.Windows.Forms.Button
+    Friend WithEvents Txt_Sg_Setor As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Setor As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Setor As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Localiza_Setor As System.Windows.Forms.Button
+    Friend WithEvents Txt_Id_Setor As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Reg_Ult_Cbo As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,51 @@
+Partial Class Frm_Operacao_Os
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Tsp_Barra_Opcoes As System.Windows.Forms.ToolStrip
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Novo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Salvar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Excluir As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Localizar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Primeiro As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Anterior As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Proximo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Ultimo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Tsp_Barra_Opcoes_Tsb_Fechar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Sts_Barra_Situacao As System.Windows.Forms.StatusStrip
+    Friend WithEvents Sts_Barra_Situacao_Tssl_Data_Cadastro As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Sts_Barra_Situacao_Tssl_Ultima_Movimentacao As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Sts_Barra_Situacao_Tssl_Usuario_Data As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Ttp_TextoAjuda As System.Windows.Forms.ToolTip
+    Friend WithEvents Gbx_Dados As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_Id As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Id As System.Windows.Forms.Label
+    Friend WithEvents Txt_Id_Sub As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Dt_Abertura As System.Windows.Forms.Label
+    Friend WithEvents Dtp_Dt_Abertura As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Btn_Reg_Ult_Tipo_Servico As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Pri_Tipo_Servico As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Prox_Tipo_Servico As System.Windows.Forms.Button
+    Friend WithEvents Btn_Reg_Ant_Tipo_Servico As System.Windows.Forms.Button
+    Friend WithEvents Btn_Cadastro_Tipo_Servico As System.Windows.Forms.Button
+    Friend WithEvents Txt_Sg_Tipo_Servico As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_Tipo_Servico As System.Windows.Forms.Label
+    Friend WithEvents Txt_Ds_Tipo_Servico As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_Localiza_Tipo_Servico As System.Windows.Forms.Button
+    Friend WithEvents Txt_Id_Tipo_Servico As System.Windows.Forms.TextBox
+    Friend WithEvents Gbx_Pesquisa_Ponto_Referencia As System.Windows.Forms.GroupBox
+    Friend WithEvents Tcl_Pesquisa_Ponto_Referencia As System.Windows.Forms.TabControl
+    Friend WithEvents Tcl_Pesquisa_Ponto_Referencia_Tpg_Un_Consumidor As System.Windows.Forms.TabPage
+    Friend WithEvents Tcl_Pesquisa_Ponto_Referencia_Tpg_Un_Transformador As System.Windows.Forms.TabPage
+    Friend WithEvents Tcl_Pesquisa_Ponto_Referencia_Tpg_Un_Seccionador As System.Windows.Forms.TabPage
+    Friend WithEvents Tcl_Pesquisa_Ponto_Referencia_Tpg_Un_Regulador As System.Windows.Forms.TabPage
+    Friend WithEvents Tcl_Pesquisa_Ponto_Referencia_Tpg_Un_Compensador As System.Windows.Forms.TabPage
+    Friend WithEvents Gbx_Un_Consumidor_Criterio_Pesquisa As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_Un_Consumidor_Criterio_Pesquisa As System.Windows.Forms.TextBox
+    Friend WithEvents Dtp_Un_Consumidor_Periodo_Ini As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Dtp_Un_Consumidor_Periodo_Fim As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Lbl_Vw_Un_Consumidor_Sit_Pos_Vip As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Un_Consumidor_Periodo_Ini As System.Windows.Forms.Label
+End Class

@@ -10,6 +10,7 @@ Partial Public Class Frm_Cadastro_Colaborador
     Dim istr_Method_Exclude_Form_List As String = String.Empty
     Dim istr_Table_Name As String = String.Empty
     Dim istr_View_Name As String = String.Empty
+    Dim itbl_Categoria_Cnh As DataTable
 
     Public Sub New(Optional Method_Exclude_Form_List As String = "", Optional ByVal Id As Double = 0, Optional Criterion_Owner As String = "")
 
@@ -80,5 +81,204 @@ Partial Public Class Frm_Cadastro_Colaborador
 
     End Sub
 
+
+    ''' <summary>
+    ''' The field controls. The constructor may call Localizar before the background thread has filled the list,
+    ''' so where it is still Nothing it is built here.
+    ''' </summary>
+    Private Function Get_Fields_Control() As System.Windows.Forms.Control()
+        If Me.ICtrl_Fields_Control_Search Is Nothing Then Initialize_Controls()
+        Return Me.ICtrl_Fields_Control_Search
+    End Function
+
+    ''' <summary>The view when one exists, else the table.</summary>
+    Private Function Get_Source_Name() As String
+        Return CStr(IIf(Me.istr_View_Name.Trim.Length = 0, Me.istr_Table_Name, Me.istr_View_Name))
+    End Function
+
+    ''' <summary>
+    ''' Opens the employee that pNavigate reaches from pId (CO_Navigate_Broad: pId itself), inside the owner's
+    ''' criterion; where there is none (an unknown Id, the end of the table) the open record stays.
+    ''' </summary>
+    Private Sub Localizar(ByVal pId As Double, ByVal pNavigate As Integer)
+        Dim vId As Double = Falcon_Dic.Clas_Objetos.Navigate_Id(Me.istr_Table_Name, pId, pNavigate, Me.istr_Criterion_Owner, Falcon_Sup.Clas_Main.Integracao.BD_Falcon)
+
+        If vId > 0 Then
+            Falcon_Dic.Clas_Objetos.Load_Record(Get_Fields_Control(), Get_Source_Name(), vId, Falcon_Sup.Clas_Main.Integracao.BD_Falcon)
+            Me.idbl_Ctrl_Ids = vId
+            Falcon_Dic.Clas_Objetos.Rule_Inicialize_Tools_Bars_Criterion_Onwer(Me.Tsp_Barra_Opcoes, Me.istr_Criterion_Owner)
+        End If
+    End Sub
+
+    Private Sub Frm_Cadastro_Colaborador_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        ' Objetivo: Evento Load (carrega dados no carregamento do formulario)
+
+        If Not Me.Owner Is Nothing Then
+            Me.Icon = Me.Owner.Icon
+            If Me.Owner.Name.Contains(Falcon_Dic.Clas_Objetos.CO_Form_List_Prefix) Then
+                Falcon_Sup.Clas_Main.Center_Form_By_Owner(Me, Me.Owner)
+                Me.Top = Me.Top + 30 ' Chumbado deslocar 30 pixel´s para baixo
+            End If
+        End If
+
+        '*** Categorias de CNH.
+        Me.itbl_Categoria_Cnh = Falcon_Sup.Clas_MySQL.Get_Data_Table("SELECT `sigla`, `descricao` FROM " & Falcon_Sup.Clas_Main.Integracao.BD_Falcon & ".`categoria_cnh` WHERE `ativo` = 1 ORDER BY `id`")
+        For Each vRow As DataRow In Me.itbl_Categoria_Cnh.Rows
+            Me.Cbx_Categoria_Cnh.Items.Add(vRow("sigla").ToString)
+        Next
+
+        ' The combo had no items when the constructor opened the record, so the record is shown again.
+        If Me.idbl_Ctrl_Ids > 0 Then
+            Localizar(Me.idbl_Ctrl_Ids, Falcon_Dic.Clas_Objetos.CO_Navigate_Broad)
+        Else
+            Me.Tsp_Barra_Opcoes_Tsb_Novo.PerformClick()
+        End If
+
+    End Sub
+
+    Private Sub Cbx_Categoria_Cnh_SelectedIndexChanged(sender As Object, e As EventArgs) Handles Cbx_Categoria_Cnh.SelectedIndexChanged
+        Me.Lbl_Ajuda_Categoria.Text = If(Me.Cbx_Categoria_Cnh.SelectedIndex < 0, "", Me.itbl_Categoria_Cnh.Rows(Me.Cbx_Categoria_Cnh.SelectedIndex)("descricao").ToString)
+    End Sub
+
+    Private Sub Frm_Cadastro_Colaborador_FormClosed(sender As Object, e As FormClosedEventArgs) Handles MyBase.FormClosed
+        If Not Me.Owner Is Nothing Then
+            Me.Owner.BringToFront()
+        End If
+
+        Me.Dispose()
+    End Sub
+
+    Private Sub Frm_Cadastro_Colaborador_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+        If Not Me.Owner Is Nothing Then
+            If Me.istr_Method_Exclude_Form_List.Trim.Length > 0 Then
+                CallByName(Me.Owner, Me.istr_Method_Exclude_Form_List, CallType.Method, Me) ' Metodo para Beconado tela principal
+            End If
+        End If
+    End Sub
+
+    Private Sub Frm_Cadastro_Colaborador_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
+        ' Objetivo: trata o acionamento das toolbars pelo teclado
+
+        If e.Control Then
+            Select Case e.KeyCode
+                Case Keys.N
+                    e.SuppressKeyPress = True
+                    Me.Tsp_Barra_Opcoes_Tsb_Novo.PerformClick()
+                Case Keys.S
+                    e.SuppressKeyPress = True
+                    Me.Tsp_Barra_Opcoes_Tsb_Salvar.PerformClick()
+                Case Keys.E
+                    e.SuppressKeyPress = True
+                    Me.Tsp_Barra_Opcoes_Tsb_Excluir.PerformClick()
+                Case Keys.L
+                    e.SuppressKeyPress = True
+                    Me.Tsp_Barra_Opcoes_Tsb_Localizar.PerformClick()
+                Case Keys.I
+                    e.SuppressKeyPress = True
+                    Me.Tsp_Barra_Opcoes_Tsb_Imprimir.PerformClick()
+                Case Keys.F
+                    e.SuppressKeyPress = True
+                    Me.Tsp_Barra_Opcoes_Tsb_Fechar.PerformClick()
+            End Select
+        Else
+            Select Case e.KeyCode
+                Case Keys.Escape
+                    e.SuppressKeyPress = True
+                    Me.Tsp_Barra_Opcoes_Tsb_Fechar.PerformClick()
+                ' The key still reaches the active control, so Txt_Id and Txt_Id_X load their row on Enter.
+                Case Keys.Enter
+                    Me.SelectNextControl(Me.ActiveControl, True, True, True, False)
+            End Select
+        End If
+    End Sub
+
+    Private Sub Tsp_Barra_Opcoes_Tsb_Novo_Click(sender As Object, e As EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Novo.Click
+        Falcon_Dic.Clas_Objetos.Clear_Record(Get_Fields_Control(), Me.istr_Table_Name, Falcon_Sup.Clas_Main.Integracao.BD_Falcon)
+        Me.idbl_Ctrl_Ids = 0
+        Me.Txt_Id.Text = "0"
+        Initialize_Value_Default()
+        Me.Tsp_Barra_Opcoes_Tsb_Salvar.Enabled = True
+        Me.Tsp_Barra_Opcoes_Tsb_Excluir.Enabled = False
+    End Sub
+
+    Private Sub Tsp_Barra_Opcoes_Tsb_Salvar_Click(sender As Object, e As EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Salvar.Click
+        Try
+            Me.idbl_Ctrl_Ids = Falcon_Dic.Clas_Objetos.Save_Record(Get_Fields_Control(), Me.istr_Table_Name, Val(Me.Txt_Id.Text), Falcon_Sup.Clas_Main.Integracao.BD_Falcon)
+            Me.Txt_Id.Text = Me.idbl_Ctrl_Ids.ToString
+            Falcon_Dic.Clas_Objetos.Rule_Inicialize_Tools_Bars_Criterion_Onwer(Me.Tsp_Barra_Opcoes, Me.istr_Criterion_Owner)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+        End Try
+    End Sub
+
+    Private Sub Tsp_Barra_Opcoes_Tsb_Excluir_Click(sender As Object, e As EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Excluir.Click
+        If MsgBox("Confirma a exclusão do colaborador " & Me.Txt_Id.Text & "?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question) = MsgBoxResult.Yes Then
+            Falcon_Dic.Clas_Objetos.Delete_Record(Me.istr_Table_Name, Val(Me.Txt_Id.Text), Falcon_Sup.Clas_Main.Integracao.BD_Falcon)
+            Me.Tsp_Barra_Opcoes_Tsb_Novo.PerformClick()
+        End If
+    End Sub
+
+    Private Sub Tsp_Barra_Opcoes_Tsb_Localizar_Click(sender As Object, e As EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Localizar.Click
+        Localizar(Falcon_Dic.Frm_Pesquisa.Pesquisar(Me, Get_Source_Name().Replace("`", ""), Falcon_Sup.Clas_Main.Integracao.BD_Falcon, False), Falcon_Dic.Clas_Objetos.CO_Navigate_Broad)
+    End Sub
+
+    Private Sub Tsp_Barra_Opcoes_Tsb_Imprimir_Click(sender As Object, e As EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Imprimir.Click
+        Falcon_Rel.mRelat.Imprimir_Campos(Me, Get_Fields_Control())
+    End Sub
+
+    Private Sub Tsp_Barra_Opcoes_Tsb_Primeiro_Click(sender As Object, e As EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Primeiro.Click
+        Localizar(Val(Me.Txt_Id.Text), Falcon_Dic.Clas_Objetos.CO_Navigate_First)
+    End Sub
+
+    Private Sub Tsp_Barra_Opcoes_Tsb_Anterior_Click(sender As Object, e As EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Anterior.Click
+        Localizar(Val(Me.Txt_Id.Text), Falcon_Dic.Clas_Objetos.CO_Navigate_Previous)
+    End Sub
+
+    Private Sub Tsp_Barra_Opcoes_Tsb_Proximo_Click(sender As Object, e As EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Proximo.Click
+        Localizar(Val(Me.Txt_Id.Text), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)
+    End Sub
+
+    Private Sub Tsp_Barra_Opcoes_Tsb_Ultimo_Click(sender As Object, e As EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Ultimo.Click
+        Localizar(Val(Me.Txt_Id.Text), Falcon_Dic.Clas_Objetos.CO_Navigate_Last)
+    End Sub
+
+    Private Sub Tsp_Barra_Opcoes_Tsb_Fechar_Click(sender As Object, e As EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Fechar.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>Makes the open employee the default one: padrao 1 on it and 0 on the others.</summary>
+    Private Sub Tsp_Barra_Opcoes_Tsb_Padrao_Click(sender As Object, e As EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Padrao.Click
+        If Val(Me.Txt_Id.Text) > 0 Then
+            Falcon_Sup.Clas_MySQL.Execute_Command("UPDATE " & Falcon_Sup.Clas_Main.Integracao.BD_Falcon & "." & Me.istr_Table_Name & " SET `padrao` = (`id` = @p0)", Val(Me.Txt_Id.Text))
+        End If
+    End Sub
+
+    Private Sub Txt_Id_KeyDown(sender As Object, e As KeyEventArgs) Handles Txt_Id.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            Localizar(Val(Me.Txt_Id.Text), Falcon_Dic.Clas_Objetos.CO_Navigate_Broad)
+        End If
+    End Sub
+
+    ''' <summary>Setor, Profissão and Cbo: Id + Enter shows the row (an unknown Id clears it).</summary>
+    Private Sub Txt_Id_Sub_Tabelas_KeyDown(sender As Object, e As KeyEventArgs) Handles Txt_Id_Setor.KeyDown, Txt_Id_Profissao.KeyDown, Txt_Id_Cbo.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            Falcon_Dic.Clas_Objetos.Fill_Sub_Table(sender, Falcon_Dic.Clas_Objetos.Get_Control_Fields_Sub_Tables(Me, sender.Name))
+        End If
+    End Sub
+
+    Private Sub Btn_Sub_Tabelas_Click(sender As Object, e As EventArgs) Handles Btn_Reg_Pri_Setor.Click, Btn_Reg_Ant_Setor.Click, Btn_Reg_Prox_Setor.Click, Btn_Reg_Ult_Setor.Click, Btn_Localiza_Setor.Click, Btn_Cadastro_Setor.Click,
+                                                                             Btn_Reg_Pri_Profissao.Click, Btn_Reg_Ant_Profissao.Click, Btn_Reg_Prox_Profissao.Click, Btn_Reg_Ult_Profissao.Click, Btn_Localiza_Profissao.Click, Btn_Cadastro_Profissao.Click,
+                                                                             Btn_Reg_Pri_Cbo.Click, Btn_Reg_Ant_Cbo.Click, Btn_Reg_Prox_Cbo.Click, Btn_Reg_Ult_Cbo.Click, Btn_Localiza_Cbo.Click, Btn_Cadastro_Cbo.Click
+        Falcon_Dic.Clas_Objetos.Sub_Table_Button_Click(Me, sender)
+    End Sub
+
+    ''' <summary>Loads an image file chosen in Ofd_Imagens as the employee's photo.</summary>
+    Private Sub Pbx_Imagem_Colaborador_DoubleClick(sender As Object, e As EventArgs) Handles Pbx_Imagem_Colaborador.DoubleClick
+        If Me.Ofd_Imagens.ShowDialog(Me) = DialogResult.OK Then
+            Me.Pbx_Imagem_Colaborador.Image = Image.FromStream(New IO.MemoryStream(IO.File.ReadAllBytes(Me.Ofd_Imagens.FileName)))
+        End If
+    End Sub
 
 End Class

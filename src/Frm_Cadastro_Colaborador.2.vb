@@ -226,20 +226,9 @@ Partial Public Class Frm_Cadastro_Colaborador
         Falcon_Rel.mRelat.Imprimir_Campos(Me, Get_Fields_Control())
     End Sub
 
-    Private Sub Tsp_Barra_Opcoes_Tsb_Primeiro_Click(sender As Object, e As EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Primeiro.Click
-        Localizar(Val(Me.Txt_Id.Text), Falcon_Dic.Clas_Objetos.CO_Navigate_First)
-    End Sub
-
-    Private Sub Tsp_Barra_Opcoes_Tsb_Anterior_Click(sender As Object, e As EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Anterior.Click
-        Localizar(Val(Me.Txt_Id.Text), Falcon_Dic.Clas_Objetos.CO_Navigate_Previous)
-    End Sub
-
-    Private Sub Tsp_Barra_Opcoes_Tsb_Proximo_Click(sender As Object, e As EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Proximo.Click
-        Localizar(Val(Me.Txt_Id.Text), Falcon_Dic.Clas_Objetos.CO_Navigate_Next)
-    End Sub
-
-    Private Sub Tsp_Barra_Opcoes_Tsb_Ultimo_Click(sender As Object, e As EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Ultimo.Click
-        Localizar(Val(Me.Txt_Id.Text), Falcon_Dic.Clas_Objetos.CO_Navigate_Last)
+    Private Sub Tsp_Barra_Opcoes_Tsb_Navegar_Click(sender As Object, e As EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Primeiro.Click, Tsp_Barra_Opcoes_Tsb_Anterior.Click, Tsp_Barra_Opcoes_Tsb_Proximo.Click, Tsp_Barra_Opcoes_Tsb_Ultimo.Click
+        ' Primeiro, Anterior, Proximo and Ultimo are CO_Navigate_First to CO_Navigate_Last in that order.
+        Localizar(Val(Me.Txt_Id.Text), Array.IndexOf({Me.Tsp_Barra_Opcoes_Tsb_Primeiro, Me.Tsp_Barra_Opcoes_Tsb_Anterior, Me.Tsp_Barra_Opcoes_Tsb_Proximo, Me.Tsp_Barra_Opcoes_Tsb_Ultimo}, sender) + Falcon_Dic.Clas_Objetos.CO_Navigate_First)
     End Sub
 
     Private Sub Tsp_Barra_Opcoes_Tsb_Fechar_Click(sender As Object, e As EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Fechar.Click

@@ -21,6 +21,142 @@ Imports Falcon_Rel.mRelat
 Partial Public Class Frm_Operacao_Os
     Inherits System.Windows.Forms.Form
 
+#Region "Construtor"
+    ''' <summary>
+    ''' Method_Exclude_Form_List is the name of a method on the owner, called when the form closes; an Id above
+    ''' zero opens that order.
+    ''' </summary>
+    Public Sub New(Optional ByVal Method_Exclude_Form_List As String = "",
+                   Optional ByVal Id As Double = 0,
+                   Optional ByVal Criterion_Owner As String = "")
+
+        InitializeComponent()
+
+        istr_Method_Exclude_Form_List = Method_Exclude_Form_List
+        istr_Criterion_Owner = Criterion_Owner
+        istr_Table_Name = Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString())
+        ibln_control_search = True
+
+        ' Filtro Un Consumidor
+        Falcon_Dic.Mod_Principal.Load_ComboBoxFilter(Cbx_Vw_Un_Consumidor_Sit_Pos_Vip, Clas_Main.Integracao.BD_Falcon, Clas_Main.Integracao.BD_Falcon, True)
+
+        If Id > 0 Then
+            Localizar(Id, Falcon_Dic.Clas_Objetos.CO_Navigate_Broad)
+        End If
+
+    End Sub
+#End Region 'Construtor
+
+#Region "Ordem de Serviço"
+    ''' <summary>The order's controls: those whose columns the view (else the table) has.</summary>
+    Private Function Get_Fields_Control() As Control()
+        Return Falcon_Dic.Clas_Objetos.Get_Fields_Control(Me, Get_Source_Name(), 0, "", False)
+    End Function
+
+    Private Function Get_Source_Name() As String
+        Return CStr(IIf(Falcon_Dic.Mod_Structure_Table.Valid_Table_Exists("vw_" & istr_Table_Name, ""), "vw_" & istr_Table_Name, istr_Table_Name))
+    End Function
+
+    ''' <summary>
+    ''' Opens the order that pNavigate reaches from pId (CO_Navigate_Broad: pId itself), inside the owner's
+    ''' criterion; where there is none the open order stays.
+    ''' </summary>
+    Private Sub Localizar(ByVal pId As Double, ByVal pNavigate As Integer)
+        Dim vId As Double = Falcon_Dic.Clas_Objetos.Navigate_Id(istr_Table_Name, pId, pNavigate, istr_Criterion_Owner, Clas_Main.Integracao.BD_Falcon)
+
+        If vId > 0 Then
+            Falcon_Dic.Clas_Objetos.Load_Record(Get_Fields_Control(), Get_Source_Name(), vId, Clas_Main.Integracao.BD_Falcon)
+            idbl_Ctrl_Ids = vId
+            Falcon_Dic.Clas_Objetos.Rule_Inicialize_Tools_Bars_Criterion_Onwer(Tsp_Barra_Opcoes, istr_Criterion_Owner)
+        End If
+    End Sub
+
+    Private Sub Tsp_Barra_Opcoes_Tsb_Novo_Click(sender As Object, e As EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Novo.Click
+        Falcon_Dic.Clas_Objetos.Clear_Record(Get_Fields_Control(), istr_Table_Name, Clas_Main.Integracao.BD_Falcon)
+        idbl_Ctrl_Ids = 0
+        Txt_Id.Text = "0"
+        Tsp_Barra_Opcoes_Tsb_Salvar.Enabled = True
+        Tsp_Barra_Opcoes_Tsb_Excluir.Enabled = False
+    End Sub
+
+    Private Sub Tsp_Barra_Opcoes_Tsb_Salvar_Click(sender As Object, e As EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Salvar.Click
+        Try
+            idbl_Ctrl_Ids = Falcon_Dic.Clas_Objetos.Save_Record(Get_Fields_Control(), istr_Table_Name, Val(Txt_Id.Text), Clas_Main.Integracao.BD_Falcon)
+            Txt_Id.Text = idbl_Ctrl_Ids.ToString
+            Falcon_Dic.Clas_Objetos.Rule_Inicialize_Tools_Bars_Criterion_Onwer(Tsp_Barra_Opcoes, istr_Criterion_Owner)
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+        End Try
+    End Sub
+
+    Private Sub Tsp_Barra_Opcoes_Tsb_Excluir_Click(sender As Object, e As EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Excluir.Click
+        If MsgBox("Confirma a exclusão da ordem de serviço " & Txt_Id.Text & "?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question) = MsgBoxResult.Yes Then
+            Falcon_Dic.Clas_Objetos.Delete_Record(istr_Table_Name, Val(Txt_Id.Text), Clas_Main.Integracao.BD_Falcon)
+            Tsp_Barra_Opcoes_Tsb_Novo.PerformClick()
+        End If
+    End Sub
+
+    Private Sub Tsp_Barra_Opcoes_Tsb_Localizar_Click(sender As Object, e As EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Localizar.Click
+        Localizar(Falcon_Dic.Frm_Pesquisa.Pesquisar(Me, Get_Source_Name(), Clas_Main.Integracao.BD_Falcon, False), Falcon_Dic.Clas_Objetos.CO_Navigate_Broad)
+    End Sub
+
+    Private Sub Tsp_Barra_Opcoes_Tsb_Navegar_Click(sender As Object, e As EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Primeiro.Click, Tsp_Barra_Opcoes_Tsb_Anterior.Click, Tsp_Barra_Opcoes_Tsb_Proximo.Click, Tsp_Barra_Opcoes_Tsb_Ultimo.Click
+        ' Primeiro, Anterior, Proximo and Ultimo are CO_Navigate_First to CO_Navigate_Last in that order.
+        Localizar(Val(Txt_Id.Text), Array.IndexOf({Tsp_Barra_Opcoes_Tsb_Primeiro, Tsp_Barra_Opcoes_Tsb_Anterior, Tsp_Barra_Opcoes_Tsb_Proximo, Tsp_Barra_Opcoes_Tsb_Ultimo}, sender) + Falcon_Dic.Clas_Objetos.CO_Navigate_First)
+    End Sub
+
+    Private Sub Tsp_Barra_Opcoes_Tsb_Fechar_Click(sender As Object, e As EventArgs) Handles Tsp_Barra_Opcoes_Tsb_Fechar.Click
+        Me.Close()
+    End Sub
+
+    Private Sub Txt_Id_KeyDown(sender As Object, e As KeyEventArgs) Handles Txt_Id.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            Localizar(Val(Txt_Id.Text), Falcon_Dic.Clas_Objetos.CO_Navigate_Broad)
+        End If
+    End Sub
+#End Region 'Ordem de Serviço
+
+#Region "Tipo de Serviço"
+    ''' <summary>Id + Enter shows the type of service and its deadlines (an unknown Id clears them).</summary>
+    Private Sub Txt_Id_Tipo_Servico_KeyDown(sender As Object, e As KeyEventArgs) Handles Txt_Id_Tipo_Servico.KeyDown
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            Falcon_Dic.Clas_Objetos.Fill_Sub_Table(Txt_Id_Tipo_Servico, Falcon_Dic.Clas_Objetos.Get_Control_Fields_Sub_Tables(Me, Txt_Id_Tipo_Servico.Name))
+        End If
+    End Sub
+
+    Private Sub Btn_Sub_Tabelas_Click(sender As Object, e As EventArgs) Handles Btn_Reg_Pri_Tipo_Servico.Click, Btn_Reg_Ant_Tipo_Servico.Click, Btn_Reg_Prox_Tipo_Servico.Click, Btn_Reg_Ult_Tipo_Servico.Click, Btn_Localiza_Tipo_Servico.Click, Btn_Cadastro_Tipo_Servico.Click
+        Falcon_Dic.Clas_Objetos.Sub_Table_Button_Click(Me, sender)
+    End Sub
+#End Region 'Tipo de Serviço
+
+#Region "Método - Btn_Un_Consumidor_Pesquisar_Click"
+    ''' <summary>
+    ''' Fills the grid from its table: every row with no column chosen, the rows between the two dates (whole days)
+    ''' when the chosen column is a date, else the rows whose column equals the text typed.
+    ''' </summary>
+    Private Sub Btn_Un_Consumidor_Pesquisar_Click(sender As Object, e As EventArgs) Handles Btn_Un_Consumidor_Pesquisar.Click
+        Dim vWhere As String = ""
+        Dim vValues() As Object = {}
+
+        If Convert.ToInt64(Falcon_Dic.Mod_Principal.GetKey_ComboBoxFilter(Cbx_Vw_Un_Consumidor_Sit_Pos_Vip)) > 0 Then
+            Dim vColumn As String = "`" & Falcon_Dic.Mod_Principal.GetColumnName_ComboBoxFilter(Cbx_Vw_Un_Consumidor_Sit_Pos_Vip) & "`"
+            ' The combo's own handler enables the two date pickers for a date column.
+            If Dtp_Un_Consumidor_Periodo_Ini.Enabled Then
+                vWhere = vColumn & " >= @p0 AND " & vColumn & " < @p1"
+                vValues = {Dtp_Un_Consumidor_Periodo_Ini.Value.Date, Dtp_Un_Consumidor_Periodo_Fim.Value.Date.AddDays(1)}
+            ElseIf Txt_Un_Consumidor_Criterio_Pesquisa.Text.Trim.Length > 0 Then
+                vWhere = vColumn & " = @p0"
+                vValues = {Txt_Un_Consumidor_Criterio_Pesquisa.Text.Trim}
+            End If
+        End If
+
+        Falcon_Dic.Mod_DataGrid.Carrega_DataGrid_Fill(Dwg_Vw_Un_Consumidor_Sit_Pos_Vip, Clas_Main.Integracao.BD_Falcon, Clas_Main.Integracao.BD_Falcon,
+                                                      Clas_Pad_Pesq.Get_Table_Name(Dwg_Vw_Un_Consumidor_Sit_Pos_Vip.Name), vWhere, "`id`", vValues)
+    End Sub
+#End Region 'Método - Btn_Un_Consumidor_Pesquisar_Click
+
 #Region "Método - Dwg_Sub_Tabelas_CellDoubleClick"
     ''' <summary>
     ''' Any error raised while loading is swallowed here and in Load_Ponto_Referencia, so the form

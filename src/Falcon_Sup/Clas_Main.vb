@@ -42,7 +42,7 @@ Public Class Clas_Main
     Public Shared Function GetImageFromBLOB(ByVal pValue As Object) As Image
         If IsDBNull(pValue) OrElse pValue Is Nothing OrElse CType(pValue, Byte()).Length = 0 Then Return Nothing
         Try
-            Return New Bitmap(New MemoryStream(CType(pValue, Byte())))
+            Return Image.FromStream(New MemoryStream(CType(pValue, Byte())), False, True)
         Catch ex As ArgumentException
             Return Nothing
         End Try

@@ -6,4 +6,4 @@ bash scripts/setup.sh fresh
 dotnet build tests/FalconOpe.Tests/FalconOpe.Tests.vbproj -c Release -nologo -v q
 runner=$(ls ~/.nuget/packages/nunit.consolerunner/3.16.3/tools/nunit3-console.exe)
 export MONO_IOMAP=all
-xvfb-run -a mono "$runner" --inprocess --noresult tests/FalconOpe.Tests/bin/Release/net48/FalconOpe.Tests.dll
+timeout 1800 xvfb-run -a mono "$runner" --inprocess --noresult tests/FalconOpe.Tests/bin/Release/net48/FalconOpe.Tests.dll

@@ -53,14 +53,16 @@ Friend Module Mod_Ui
         Dim vTimer As New Timer With {.Interval = 200}
         AddHandler vTimer.Tick,
             Sub()
-                For Each vForm As Form In Application.OpenForms
-                    If vForm.Modal AndAlso vForm.Visible Then
-                        vTimer.Stop()
-                        vTimer.Dispose()
-                        pAnswer(vForm)
-                        Exit For
-                    End If
-                Next
+                Dim vDialog As Form = Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.Modal AndAlso f.Visible)
+                If vDialog Is Nothing Then Return
+                vTimer.Dispose()
+                ' A failed answer closes the dialog, so that the test goes on to fail on its assertions.
+                Try
+                    pAnswer(vDialog)
+                Catch ex As Exception
+                    Console.WriteLine(ex)
+                    vDialog.Close()
+                End Try
             End Sub
         vTimer.Start()
     End Sub

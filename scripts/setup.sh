@@ -4,8 +4,9 @@
 set -e
 cd "$(dirname "$0")/.."
 need=""
-for p in mono-complete:mono mariadb-server:mariadbd xvfb:Xvfb cups:cupsd cups-pdf:/usr/lib/cups/backend/cups-pdf imagemagick:import xauth:xauth; do
-  command -v "${p#*:}" >/dev/null 2>&1 || [ -e "${p#*:}" ] || need="$need ${p%%:*}"
+for p in mono-complete:/usr/bin/mono mariadb-server:/usr/sbin/mariadbd xvfb:/usr/bin/Xvfb cups:/usr/sbin/cupsd \
+         cups-pdf:/usr/lib/cups/backend/cups-pdf imagemagick:/usr/bin/import xauth:/usr/bin/xauth; do
+  [ -e "${p#*:}" ] || need="$need ${p%%:*}"
 done
 if [ -n "$need" ]; then
   apt-get update -qq

@@ -1,6 +1,3 @@
-Imports System.IO
-Imports Falcon_Sup
-
 ''' <summary>
 ''' The form's objects: tool bars, field controls and their values, and the record cycle that the register
 ''' forms share (load, save, delete, clear, navigate; sub-tables by id).

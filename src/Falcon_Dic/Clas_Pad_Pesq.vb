@@ -1,5 +1,3 @@
-Imports Falcon_Sup
-
 ''' <summary>
 ''' Search patterns: the tables behind the search controls and the landmark look-ups.
 ''' </summary>

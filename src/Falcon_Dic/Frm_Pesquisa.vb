@@ -1,5 +1,3 @@
-Imports Falcon_Sup
-
 ''' <summary>
 ''' The search dialog over one table: a filter combo, a text and a grid. A double-click or Enter on a row (or
 ''' Btn_Selecionar) returns its id. Editable, the grid takes changes and Btn_Salvar writes them to the table.

@@ -1,5 +1,3 @@
-Imports Falcon_Sup
-
 Public Module Mod_DataGrid
 
     ''' <summary>

@@ -1,5 +1,3 @@
-Imports Falcon_Sup
-
 Public Module Mod_Structure_Table
 
     ''' <summary>Whether table or view pName (backticks allowed) exists in pBD; "" means BD_Falcon.</summary>

@@ -1,5 +1,3 @@
-Imports System.Drawing.Printing
-
 ''' <summary>
 ''' Reports: the fields of a form, a caption and a value a line, in a print preview that prints to the default
 ''' printer.

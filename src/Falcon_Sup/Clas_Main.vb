@@ -1,6 +1,3 @@
-Imports System.Configuration
-Imports System.IO
-
 ''' <summary>
 ''' Support shared by the modules: connection settings, strings, images and forms.
 ''' </summary>

@@ -1,5 +1,3 @@
-Imports MySqlConnector
-
 ''' <summary>
 ''' Database access. Each call opens its own pooled connection, so a form may query from a background
 ''' thread while its UI thread queries too.

@@ -1,7 +1,5 @@
 ' Stand-in for Microsoft ADO (ADODB, a COM library that Mono does not have). It holds only what the
 ' module calls: a Recordset that Open fills through MySqlConnector and that is read row by row.
-Imports System.Data
-Imports MySqlConnector
 
 Namespace ADODB
 

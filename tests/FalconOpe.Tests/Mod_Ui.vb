@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>Helpers that act as a user would: raise a control's events and answer the dialogs a click opens.</summary>
 Friend Module Mod_Ui
 

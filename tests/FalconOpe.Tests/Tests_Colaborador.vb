@@ -1,5 +1,3 @@
-Imports System.IO
-
 ''' <summary>The employee register, driven through the form as the start creates it.</summary>
 <TestFixture>
 Public Class Tests_Colaborador

@@ -43,7 +43,10 @@ Public Class Clas_Objetos
         Return Clas_Pad_Pesq.Get_Table_Name(pControl.Name)
     End Function
 
-    ''' <summary>The controls of pForm whose names map to columns of pTable (a table or a view) of pBD ("" BD_Falcon).</summary>
+    ''' <summary>
+    ''' The controls of pForm whose names map to columns of pTable (a table or a view) of pBD ("" BD_Falcon). pLevel and
+    ''' pAll are taken as the forms pass them; no result depends on them.
+    ''' </summary>
     Public Shared Function Get_Fields_Control(ByVal pForm As Form, ByVal pTable As String, Optional ByVal pLevel As Integer = 0,
                                               Optional ByVal pBD As String = "", Optional ByVal pAll As Boolean = False) As Control()
         Dim vColumns As DataTable = Mod_Structure_Table.Get_Columns(pTable, If(pBD = "", Clas_Main.Integracao.BD_Falcon, pBD))

@@ -1,6 +1,6 @@
 ''' <summary>
-''' The search dialog over one table: a filter combo, a text and a grid. A double-click or Enter on a row (or
-''' Btn_Selecionar) returns its id. Editable, the grid takes changes and Btn_Salvar writes them to the table.
+''' The search dialog over one table: a filter combo, a text (Enter searches) and a grid. A double-click on a row or
+''' Btn_Selecionar returns its id. Editable, the grid takes changes and Btn_Salvar writes them to the table.
 ''' </summary>
 Public Class Frm_Pesquisa
     Inherits Form

@@ -54,7 +54,7 @@ Partial Public Class Frm_Operacao_Os
     End Function
 
     Private Function Get_Source_Name() As String
-        Return CStr(IIf(Falcon_Dic.Mod_Structure_Table.Valid_Table_Exists("vw_" & istr_Table_Name, ""), "vw_" & istr_Table_Name, istr_Table_Name))
+        Return Falcon_Dic.Clas_Objetos.Get_Source(istr_Table_Name, Clas_Main.Integracao.BD_Falcon)
     End Function
 
     ''' <summary>

@@ -65,8 +65,8 @@ Public Class Clas_Objetos
         Return pId_Name.Substring(7).ToLower
     End Function
 
-    ''' <summary>The sub-table's view (vw_x) when it exists, else the table.</summary>
-    Private Shared Function Get_Source(ByVal pTable As String, ByVal pBD As String) As String
+    ''' <summary>The view of pTable (vw_ + pTable) when it exists in pBD, else the table.</summary>
+    Public Shared Function Get_Source(ByVal pTable As String, ByVal pBD As String) As String
         Return If(Mod_Structure_Table.Valid_Table_Exists("vw_" & pTable, pBD), "vw_" & pTable, pTable)
     End Function
 

@@ -129,7 +129,7 @@ Partial Class Frm_Operacao_Os_Comercial
         '
         'Dtp_Periodo_Ini
         '
-        Me.Dtp_Periodo_Ini.CustomFormat = "dd/MM/yyyy hh:mm:ss"
+        Me.Dtp_Periodo_Ini.CustomFormat = "dd/MM/yyyy HH:mm:ss"
         Me.Dtp_Periodo_Ini.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.Dtp_Periodo_Ini.Location = New System.Drawing.Point(265, 35)
         Me.Dtp_Periodo_Ini.Name = "Dtp_Periodo_Ini"
@@ -139,7 +139,7 @@ Partial Class Frm_Operacao_Os_Comercial
         'Dtp_Periodo_Fim
         '
         Me.Dtp_Periodo_Fim.Checked = False
-        Me.Dtp_Periodo_Fim.CustomFormat = "dd/MM/yyyy hh:mm:ss"
+        Me.Dtp_Periodo_Fim.CustomFormat = "dd/MM/yyyy HH:mm:ss"
         Me.Dtp_Periodo_Fim.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.Dtp_Periodo_Fim.Location = New System.Drawing.Point(442, 35)
         Me.Dtp_Periodo_Fim.Name = "Dtp_Periodo_Fim"

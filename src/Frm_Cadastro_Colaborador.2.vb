@@ -127,9 +127,10 @@ Partial Public Class Frm_Cadastro_Colaborador
             Me.Cbx_Categoria_Cnh.Items.Add(vRow("sigla").ToString)
         Next
 
-        ' The combo had no items when the constructor opened the record, so the record is shown again.
-        If Me.idbl_Ctrl_Ids > 0 Then
-            Localizar(Me.idbl_Ctrl_Ids, Falcon_Dic.Clas_Objetos.CO_Navigate_Broad)
+        ' The combo had no items when the constructor opened the record, so the record is shown again; where the
+        ' constructor found none (an unknown Id), Txt_Id is still 0 and a new record starts.
+        If Val(Me.Txt_Id.Text) > 0 Then
+            Localizar(Val(Me.Txt_Id.Text), Falcon_Dic.Clas_Objetos.CO_Navigate_Broad)
         Else
             Me.Tsp_Barra_Opcoes_Tsb_Novo.PerformClick()
         End If
@@ -246,6 +247,8 @@ Partial Public Class Frm_Cadastro_Colaborador
         If e.KeyCode = Keys.Enter Then
             e.SuppressKeyPress = True
             Localizar(Val(Me.Txt_Id.Text), Falcon_Dic.Clas_Objetos.CO_Navigate_Broad)
+            ' An unknown Id leaves the open record, so Txt_Id shows its Id again.
+            Me.Txt_Id.Text = Me.idbl_Ctrl_Ids.ToString
         End If
     End Sub
 

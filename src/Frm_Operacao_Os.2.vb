@@ -113,6 +113,8 @@ Partial Public Class Frm_Operacao_Os
         If e.KeyCode = Keys.Enter Then
             e.SuppressKeyPress = True
             Localizar(Val(Txt_Id.Text), Falcon_Dic.Clas_Objetos.CO_Navigate_Broad)
+            ' An unknown Id leaves the open order, so Txt_Id shows its Id again.
+            Txt_Id.Text = idbl_Ctrl_Ids.ToString
         End If
     End Sub
 #End Region 'Ordem de Serviço

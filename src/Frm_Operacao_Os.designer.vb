@@ -302,7 +302,7 @@ Partial Public Class Frm_Operacao_Os
         '
         'Dtp_Dt_Limite
         '
-        Me.Dtp_Dt_Limite.CustomFormat = "dd/MM/yyyy hh:mm:ss"
+        Me.Dtp_Dt_Limite.CustomFormat = "dd/MM/yyyy HH:mm:ss"
         Me.Dtp_Dt_Limite.Enabled = False
         Me.Dtp_Dt_Limite.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.Dtp_Dt_Limite.Location = New System.Drawing.Point(823, 7)
@@ -359,7 +359,7 @@ Partial Public Class Frm_Operacao_Os
         '
         'Dtp_Dt_Abertura
         '
-        Me.Dtp_Dt_Abertura.CustomFormat = "dd/MM/yyyy hh:mm:ss"
+        Me.Dtp_Dt_Abertura.CustomFormat = "dd/MM/yyyy HH:mm:ss"
         Me.Dtp_Dt_Abertura.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.Dtp_Dt_Abertura.Location = New System.Drawing.Point(425, 7)
         Me.Dtp_Dt_Abertura.Name = "Dtp_Dt_Abertura"
@@ -721,7 +721,7 @@ Partial Public Class Frm_Operacao_Os
         '
         'Dtp_Un_Consumidor_Periodo_Ini
         '
-        Me.Dtp_Un_Consumidor_Periodo_Ini.CustomFormat = "dd/MM/yyyy hh:mm:ss"
+        Me.Dtp_Un_Consumidor_Periodo_Ini.CustomFormat = "dd/MM/yyyy HH:mm:ss"
         Me.Dtp_Un_Consumidor_Periodo_Ini.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.Dtp_Un_Consumidor_Periodo_Ini.Location = New System.Drawing.Point(265, 35)
         Me.Dtp_Un_Consumidor_Periodo_Ini.Name = "Dtp_Un_Consumidor_Periodo_Ini"
@@ -731,7 +731,7 @@ Partial Public Class Frm_Operacao_Os
         'Dtp_Un_Consumidor_Periodo_Fim
         '
         Me.Dtp_Un_Consumidor_Periodo_Fim.Checked = False
-        Me.Dtp_Un_Consumidor_Periodo_Fim.CustomFormat = "dd/MM/yyyy hh:mm:ss"
+        Me.Dtp_Un_Consumidor_Periodo_Fim.CustomFormat = "dd/MM/yyyy HH:mm:ss"
         Me.Dtp_Un_Consumidor_Periodo_Fim.Format = System.Windows.Forms.DateTimePickerFormat.Custom
         Me.Dtp_Un_Consumidor_Periodo_Fim.Location = New System.Drawing.Point(442, 35)
         Me.Dtp_Un_Consumidor_Periodo_Fim.Name = "Dtp_Un_Consumidor_Periodo_Fim"

@@ -158,7 +158,7 @@ Public Class Clas_Objetos
         End Select
     End Sub
 
-    ''' <summary>Puts a column's value in a control; DBNull clears it.</summary>
+    ''' <summary>Puts a column's value in a control; DBNull clears it (a combo box then has nothing selected).</summary>
     Public Shared Sub Set_Control_Value(ByVal pControl As Control, ByVal pValue As Object)
         If TypeOf pControl Is CheckBox Then
             CType(pControl, CheckBox).Checked = Not IsDBNull(pValue) AndAlso CBool(pValue)
@@ -166,6 +166,8 @@ Public Class Clas_Objetos
             CType(pControl, DateTimePicker).Value = If(IsDBNull(pValue), Now, CDate(pValue))
         ElseIf TypeOf pControl Is PictureBox Then
             CType(pControl, PictureBox).Image = Clas_Main.GetImageFromBLOB(pValue)
+        ElseIf TypeOf pControl Is ComboBox AndAlso IsDBNull(pValue) Then
+            CType(pControl, ComboBox).SelectedIndex = -1
         Else
             pControl.Text = If(IsDBNull(pValue), "", pValue.ToString)
         End If

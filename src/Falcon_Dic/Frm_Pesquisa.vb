@@ -1,6 +1,7 @@
 ''' <summary>
 ''' The search dialog over one table: a filter combo, a text (Enter searches) and a grid. A double-click on a row or
-''' Btn_Selecionar returns its id. Editable, the grid takes changes and Btn_Salvar writes them to the table.
+''' Btn_Selecionar returns its id. Editable, the grid takes changes, Btn_Novo adds a row to it and Btn_Salvar writes
+''' them to the table.
 ''' </summary>
 Public Class Frm_Pesquisa
     Inherits Form
@@ -9,6 +10,7 @@ Public Class Frm_Pesquisa
     Friend WithEvents Txt_Criterio_Pesquisa As New TextBox With {.Width = 250}
     Friend WithEvents Btn_Pesquisar As New Button With {.Text = "Pesquisar", .AutoSize = True}
     Friend WithEvents Btn_Selecionar As New Button With {.Text = "Selecionar", .AutoSize = True}
+    Friend WithEvents Btn_Novo As New Button With {.Text = "Novo", .AutoSize = True, .Visible = False}
     Friend WithEvents Btn_Salvar As New Button With {.Text = "Salvar", .AutoSize = True, .Visible = False}
     Friend WithEvents Dwg_Pesquisa As New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False,
                                                               .SelectionMode = DataGridViewSelectionMode.FullRowSelect, .MultiSelect = False}
@@ -27,10 +29,10 @@ Public Class Frm_Pesquisa
         KeyPreview = True
         Cbx_Filtro.Name = "Cbx_" & pTable
         Dwg_Pesquisa.ReadOnly = Not pEditable
-        Dwg_Pesquisa.AllowUserToAddRows = pEditable
+        Btn_Novo.Visible = pEditable
         Btn_Salvar.Visible = pEditable
         Dim vBar As New FlowLayoutPanel With {.Dock = DockStyle.Top, .AutoSize = True}
-        vBar.Controls.AddRange({Cbx_Filtro, Txt_Criterio_Pesquisa, Btn_Pesquisar, Btn_Selecionar, Btn_Salvar})
+        vBar.Controls.AddRange({Cbx_Filtro, Txt_Criterio_Pesquisa, Btn_Pesquisar, Btn_Selecionar, Btn_Novo, Btn_Salvar})
         Controls.Add(Dwg_Pesquisa)
         Controls.Add(vBar)
         Mod_Principal.Load_ComboBoxFilter(Cbx_Filtro, pBD, pBD, True)
@@ -82,6 +84,15 @@ Public Class Frm_Pesquisa
             e.SuppressKeyPress = True
             Pesquisar()
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Adds a blank row to the grid and puts the cursor in it (the grid has no new-entry row of its own: Mono's
+    ''' DataGridView mishandles it when bound to a DataTable).
+    ''' </summary>
+    Private Sub Btn_Novo_Click(sender As Object, e As EventArgs) Handles Btn_Novo.Click
+        CType(Dwg_Pesquisa.DataSource, DataTable).Rows.Add()
+        Dwg_Pesquisa.CurrentCell = Dwg_Pesquisa.Rows(Dwg_Pesquisa.Rows.Count - 1).Cells("sigla")
     End Sub
 
     ''' <summary>Writes what the user changed in the grid to the table, then shows the table again.</summary>

@@ -138,6 +138,44 @@ Public Class Tests_Colaborador
     End Sub
 
     <Test>
+    Public Sub Txt_Id_Enter_With_An_Unknown_Id_Keeps_The_Open_Employee()
+        Dim vA As Long = New_Employee("A")
+        Dim vForm As Frm_Cadastro_Colaborador = Open_Form(Of Frm_Cadastro_Colaborador)(vA)
+        vForm.Txt_Id.Text = "999"
+        Press_Key(vForm.Txt_Id, Keys.Enter)
+        Assert.That({vForm.Txt_Id.Text, vForm.Txt_Sigla.Text}, [Is].EqualTo({vA.ToString, "A"}))
+        vForm.Txt_Sigla.Text = "B"
+        vForm.Tsp_Barra_Opcoes_Tsb_Salvar.PerformClick()
+        Assert.That(Value("SELECT sigla FROM falcon.colaborador WHERE id = @p0", vA), [Is].EqualTo("B"))
+        vForm.Close()
+    End Sub
+
+    <Test>
+    Public Sub Open_With_An_Unknown_Id_Starts_A_New_Record()
+        Dim vForm As Frm_Cadastro_Colaborador = Open_Form(Of Frm_Cadastro_Colaborador)(999)
+        Assert.That({vForm.Txt_Id.Text, vForm.Txt_Sg_Setor.Text}, [Is].EqualTo({"0", "ADM"}))
+        Assert.That(vForm.Tsp_Barra_Opcoes_Tsb_Excluir.Enabled, [Is].False)
+        vForm.Close()
+    End Sub
+
+    <Test>
+    Public Sub An_Employee_With_No_Cnh_Category_Shows_None_And_Novo_Clears_It()
+        Dim vA As Long = Insert("INSERT INTO falcon.colaborador (sigla, categoria_cnh) VALUES ('A', 'C')")
+        New_Employee("B")
+        Dim vForm As Frm_Cadastro_Colaborador = Open_Form(Of Frm_Cadastro_Colaborador)(vA)
+        Assert.That(vForm.Cbx_Categoria_Cnh.Text, [Is].EqualTo("C"))
+        vForm.Tsp_Barra_Opcoes_Tsb_Proximo.PerformClick()
+        Assert.That({vForm.Txt_Sigla.Text, vForm.Cbx_Categoria_Cnh.Text, vForm.Lbl_Ajuda_Categoria.Text}, [Is].EqualTo({"B", "", ""}))
+
+        vForm.Tsp_Barra_Opcoes_Tsb_Anterior.PerformClick()
+        vForm.Tsp_Barra_Opcoes_Tsb_Novo.PerformClick()
+        Assert.That({vForm.Cbx_Categoria_Cnh.Text, vForm.Lbl_Ajuda_Categoria.Text}, [Is].EqualTo({"", ""}))
+        vForm.Tsp_Barra_Opcoes_Tsb_Salvar.PerformClick()
+        Assert.That(Value("SELECT categoria_cnh FROM falcon.colaborador WHERE id = @p0", Val(vForm.Txt_Id.Text)), [Is].EqualTo(DBNull.Value))
+        vForm.Close()
+    End Sub
+
+    <Test>
     Public Sub Padrao_Makes_The_Open_Employee_The_Only_Default()
         Dim vA As Long = Insert("INSERT INTO falcon.colaborador (sigla, padrao) VALUES ('A', 1)")
         Dim vB As Long = New_Employee("B")
@@ -205,6 +243,28 @@ Public Class Tests_Colaborador
         vForm.Btn_Cadastro_Setor.PerformClick()
         Assert.That(Value("SELECT descricao FROM falcon.setor WHERE id = @p0", idbl_Adm), [Is].EqualTo("Administração geral"))
         Assert.That(vForm.Txt_Ds_Setor.Text, [Is].EqualTo("Administração geral"))
+        vForm.Close()
+    End Sub
+
+    <Test>
+    Public Sub Cadastro_Adds_Two_Rows_To_The_Grid_And_Stores_Them_With_No_Blank_Row()
+        Insert("INSERT INTO falcon.profissao (sigla, descricao) VALUES ('PED', 'Pedreiro')")
+        Dim vForm As Frm_Cadastro_Colaborador = Open_Form(Of Frm_Cadastro_Colaborador)()
+        Dim vShown As Integer = 0
+        On_Dialog(Sub(f)
+                      Dim vSearch As Frm_Pesquisa = CType(f, Frm_Pesquisa)
+                      For Each vSigla As String In {"MOT", "AUX"}
+                          vSearch.Btn_Novo.PerformClick()
+                          vSearch.Dwg_Pesquisa.BeginEdit(True)
+                          vSearch.Dwg_Pesquisa.EditingControl.Text = vSigla
+                      Next
+                      vSearch.Btn_Salvar.PerformClick()
+                      vShown = vSearch.Dwg_Pesquisa.Rows.Count
+                      vSearch.Close()
+                  End Sub)
+        vForm.Btn_Cadastro_Profissao.PerformClick()
+        Assert.That(Value("SELECT GROUP_CONCAT(sigla ORDER BY id) FROM falcon.profissao"), [Is].EqualTo("ELE,PED,MOT,AUX"))
+        Assert.That(vShown, [Is].EqualTo(4))
         vForm.Close()
     End Sub
 

@@ -161,6 +161,9 @@ Public Class Tests_Operacao_Os
         vForm.Txt_Id.Text = vIds(1).ToString
         Press_Key(vForm.Txt_Id, Keys.Enter)
         Assert.That(vForm.Txt_Complemento_Logradouro.Text, [Is].EqualTo("OS2"))
+        vForm.Txt_Id.Text = "999"
+        Press_Key(vForm.Txt_Id, Keys.Enter)
+        Assert.That(vForm.Txt_Id.Text, [Is].EqualTo(vIds(1).ToString))
 
         On_Dialog(Sub(f) Choose_In_Search(f, "complemento_logradouro", "OS3"))
         vForm.Tsp_Barra_Opcoes_Tsb_Localizar.PerformClick()

@@ -93,6 +93,7 @@ Public Class Frm_Pesquisa
     Private Sub Btn_Novo_Click(sender As Object, e As EventArgs) Handles Btn_Novo.Click
         CType(Dwg_Pesquisa.DataSource, DataTable).Rows.Add()
         Dwg_Pesquisa.CurrentCell = Dwg_Pesquisa.Rows(Dwg_Pesquisa.Rows.Count - 1).Cells("sigla")
+        Dwg_Pesquisa.Focus()
     End Sub
 
     ''' <summary>Writes what the user changed in the grid to the table, then shows the table again.</summary>

@@ -266,6 +266,7 @@ Public Class Frm_Operacao_Os_Comercial
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
+            If irs_Grupo_Classificacao_Comercial.State = 1 Then irs_Grupo_Classificacao_Comercial.Close()
             irs_Grupo_Classificacao_Comercial = Nothing
         End Try
 
@@ -286,7 +287,7 @@ Public Class Frm_Operacao_Os_Comercial
         Dim irs_Sub_Menu As New ADODB.Recordset
         Dim idp_DropItem As ToolStripMenuItem = Nothing
 
-        ' Any error is swallowed, so the button keeps only the items added before the failure.
+        ' An error is shown, and the button keeps only the items added before the failure.
         Try
 
             ' Carrega classificações comerciais do grupo
@@ -333,7 +334,9 @@ Public Class Frm_Operacao_Os_Comercial
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
+            If irs_Sub_Menu.State = 1 Then irs_Sub_Menu.Close()
             irs_Sub_Menu = Nothing
         End Try
 

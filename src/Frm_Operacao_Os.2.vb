@@ -365,7 +365,8 @@ Partial Public Class Frm_Operacao_Os
         Catch erro As Exception
 
         Finally
-            ' The recordset is released even when the query or a field read throws.
+            ' The recordset is closed and released even when the query or a field read throws.
+            If rs.State = 1 Then rs.Close()
             rs = Nothing
         End Try
 

@@ -49,6 +49,9 @@ Public Class Tests_Comercial
         Dim vItems = vButtons(0).DropDownItems.OfType(Of ToolStripMenuItem).ToList
         Assert.That(vItems.Select(Function(i) i.Text), [Is].EqualTo({"C1 - Baixa renda", "C2 - " & New String("x"c, 60) & "..."}))
         Assert.That(vItems(1).ToolTipText, [Is].EqualTo(vLong))
+        ' The period pickers show afternoon times in 24-hour time.
+        vForm.Dtp_Periodo_Ini.Value = New Date(2026, 1, 10, 14, 23, 0)
+        Assert.That(vForm.Dtp_Periodo_Ini.Text, [Is].EqualTo("10/01/2026 14:23:00"))
         vForm.Close()
     End Sub
 

@@ -125,7 +125,7 @@ Public Class Tests_Operacao_Os
     Public Sub Salvar_Inserts_Then_Updates_And_The_Order_Opens_Again_As_Saved()
         Dim vForm As Frm_Operacao_Os = Open_Form(Of Frm_Operacao_Os)()
         vForm.Tsp_Barra_Opcoes_Tsb_Novo.PerformClick()
-        vForm.Dtp_Dt_Abertura.Value = idt_Abertura
+        vForm.Dtp_Dt_Abertura.Value = idt_Abertura.AddHours(5)
         Choose_Service(vForm, idbl_Dias)
         Double_Click_Consumer(vForm, New_Consumer("Ana", 3))
         vForm.Tsp_Barra_Opcoes_Tsb_Salvar.PerformClick()
@@ -141,7 +141,9 @@ Public Class Tests_Operacao_Os
         Assert.That({vOpened.Txt_Id.Text, vOpened.Txt_Sg_Tipo_Servico.Text, vOpened.Txt_Prazo_Bt_Rural.Text, vOpened.Txt_Prazo_Padrao.Text, vOpened.Txt_Ds_Cep_Cidade.Text,
                      vOpened.Txt_Complemento_Logradouro.Text, vOpened.Txt_Sg_Regiao.Text},
                     [Is].EqualTo({vId.ToString, "LIG", "2", "2", "Ji-Paraná", "Frente", "R"}))
-        Assert.That(vOpened.Dtp_Dt_Limite.Value, [Is].EqualTo(idt_Abertura.AddDays(2)))
+        Assert.That(vOpened.Dtp_Dt_Limite.Value, [Is].EqualTo(idt_Abertura.AddHours(5).AddDays(2)))
+        ' An afternoon opening shows in 24-hour time.
+        Assert.That(vOpened.Dtp_Dt_Abertura.Text, [Is].EqualTo("10/01/2026 15:00:00"))
         Assert.That(vOpened.Cbx_Vw_Un_Consumidor_Sit_Pos_Vip.Items.Count, [Is].GreaterThan(1))
         vOpened.Close()
     End Sub

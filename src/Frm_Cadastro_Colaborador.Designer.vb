@@ -31,7 +31,7 @@ Partial Class Frm_Cadastro_Colaborador
         Me.Pnl_Cnh = New System.Windows.Forms.Panel()
         Me.Lbl_Categoria_Cnh = New System.Windows.Forms.Label()
         Me.Cbx_Categoria_Cnh = New System.Windows.Forms.ComboBox()
-        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Lbl_Titulo_Ajuda_Categoria = New System.Windows.Forms.Label()
         Me.Lbl_Ajuda_Categoria = New System.Windows.Forms.Label()
         Me.Lbl_Foto = New System.Windows.Forms.Label()
         Me.Pbx_Imagem_Colaborador = New System.Windows.Forms.PictureBox()
@@ -94,7 +94,7 @@ Partial Class Frm_Cadastro_Colaborador
         Me.Lbl_Id = New System.Windows.Forms.Label()
         Me.Ttp_TextoAjuda = New System.Windows.Forms.ToolTip(Me.components)
         Me.Ofd_Imagens = New System.Windows.Forms.OpenFileDialog()
-        Me.Label2 = New System.Windows.Forms.Label()
+        Me.Lbl_Id_User = New System.Windows.Forms.Label()
         Me.Txt_Id_User = New System.Windows.Forms.TextBox()
         Me.Tsp_Barra_Opcoes.SuspendLayout()
         Me.Sts_Barra_Situacao.SuspendLayout()
@@ -283,7 +283,7 @@ Partial Class Frm_Cadastro_Colaborador
         'Gbx_Dados
         '
         Me.Gbx_Dados.Controls.Add(Me.Txt_Id_User)
-        Me.Gbx_Dados.Controls.Add(Me.Label2)
+        Me.Gbx_Dados.Controls.Add(Me.Lbl_Id_User)
         Me.Gbx_Dados.Controls.Add(Me.Pnl_Cnh)
         Me.Gbx_Dados.Controls.Add(Me.Txt_Cpf)
         Me.Gbx_Dados.Controls.Add(Me.Btn_Reg_Ult_Profissao)
@@ -344,7 +344,7 @@ Partial Class Frm_Cadastro_Colaborador
         Me.Pnl_Cnh.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Pnl_Cnh.Controls.Add(Me.Lbl_Categoria_Cnh)
         Me.Pnl_Cnh.Controls.Add(Me.Cbx_Categoria_Cnh)
-        Me.Pnl_Cnh.Controls.Add(Me.Label1)
+        Me.Pnl_Cnh.Controls.Add(Me.Lbl_Titulo_Ajuda_Categoria)
         Me.Pnl_Cnh.Controls.Add(Me.Lbl_Ajuda_Categoria)
         Me.Pnl_Cnh.Controls.Add(Me.Lbl_Foto)
         Me.Pnl_Cnh.Controls.Add(Me.Pbx_Imagem_Colaborador)
@@ -383,17 +383,17 @@ Partial Class Frm_Cadastro_Colaborador
         Me.Cbx_Categoria_Cnh.Size = New System.Drawing.Size(54, 23)
         Me.Cbx_Categoria_Cnh.TabIndex = 3
         '
-        'Label1
+        'Lbl_Titulo_Ajuda_Categoria
         '
-        Me.Label1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Label1.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label1.ForeColor = System.Drawing.Color.Blue
-        Me.Label1.Location = New System.Drawing.Point(441, -1)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(442, 24)
-        Me.Label1.TabIndex = 13
-        Me.Label1.Text = "Ajuda de tipos de categoria"
-        Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Lbl_Titulo_Ajuda_Categoria.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Lbl_Titulo_Ajuda_Categoria.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_Titulo_Ajuda_Categoria.ForeColor = System.Drawing.Color.Blue
+        Me.Lbl_Titulo_Ajuda_Categoria.Location = New System.Drawing.Point(441, -1)
+        Me.Lbl_Titulo_Ajuda_Categoria.Name = "Lbl_Titulo_Ajuda_Categoria"
+        Me.Lbl_Titulo_Ajuda_Categoria.Size = New System.Drawing.Size(442, 24)
+        Me.Lbl_Titulo_Ajuda_Categoria.TabIndex = 13
+        Me.Lbl_Titulo_Ajuda_Categoria.Text = "Ajuda de tipos de categoria"
+        Me.Lbl_Titulo_Ajuda_Categoria.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'Lbl_Ajuda_Categoria
         '
@@ -1063,16 +1063,16 @@ Partial Class Frm_Cadastro_Colaborador
         '
         Me.Ofd_Imagens.FileName = "OpenFileDialog_Imagens"
         '
-        'Label2
+        'Lbl_Id_User
         '
-        Me.Label2.AutoSize = True
-        Me.Label2.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label2.Location = New System.Drawing.Point(502, 23)
-        Me.Label2.Name = "Label2"
-        Me.Label2.Size = New System.Drawing.Size(75, 15)
-        Me.Label2.TabIndex = 48
-        Me.Label2.Text = "Cód.Usuário:"
-        Me.Label2.TextAlign = System.Drawing.ContentAlignment.TopRight
+        Me.Lbl_Id_User.AutoSize = True
+        Me.Lbl_Id_User.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_Id_User.Location = New System.Drawing.Point(502, 23)
+        Me.Lbl_Id_User.Name = "Lbl_Id_User"
+        Me.Lbl_Id_User.Size = New System.Drawing.Size(75, 15)
+        Me.Lbl_Id_User.TabIndex = 48
+        Me.Lbl_Id_User.Text = "Cód.Usuário:"
+        Me.Lbl_Id_User.TextAlign = System.Drawing.ContentAlignment.TopRight
         '
         'Txt_Id_User
         '

@@ -40,7 +40,7 @@ Partial Public Class Frm_Cadastro_Colaborador
     Friend WithEvents Pnl_Cnh As System.Windows.Forms.Panel
     Friend WithEvents Lbl_Foto As System.Windows.Forms.Label
     Friend WithEvents Lbl_Ajuda_Categoria As System.Windows.Forms.Label
-    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Titulo_Ajuda_Categoria As System.Windows.Forms.Label
     Friend WithEvents Lbl_Categoria_Cnh As System.Windows.Forms.Label
     Friend WithEvents Cbx_Categoria_Cnh As System.Windows.Forms.ComboBox
     ''' <summary>
@@ -53,7 +53,7 @@ Partial Public Class Frm_Cadastro_Colaborador
     Friend WithEvents Tsp_Barra_Opcoes_Tss_Separator4 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents Tsp_Barra_Opcoes_Tsb_Padrao As System.Windows.Forms.ToolStripButton
     Friend WithEvents Txt_Id_User As System.Windows.Forms.TextBox
-    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_Id_User As System.Windows.Forms.Label
 
     '/VARIAVEIS DO FORMULARIO
 

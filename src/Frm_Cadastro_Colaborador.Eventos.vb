@@ -22,7 +22,7 @@ Partial Public Class Frm_Cadastro_Colaborador
         istr_Criterion_Owner = Criterion_Owner
 
         '*** Captura o nome da tabela.
-        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString()) & "`"
+        istr_Table_Name = "`" & Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name) & "`"
 
         '*** Verifica existencia de view.
         istr_View_Name = "`vw_" & istr_Table_Name.Replace("`", "") & "`"

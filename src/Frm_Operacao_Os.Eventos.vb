@@ -34,7 +34,7 @@ Partial Public Class Frm_Operacao_Os
 
         istr_Method_Exclude_Form_List = Method_Exclude_Form_List
         istr_Criterion_Owner = Criterion_Owner
-        istr_Table_Name = Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name.ToString())
+        istr_Table_Name = Falcon_Sup.Mod_Head.Normalize_Table_Name(Me.Name)
         ibln_control_search = True
 
         ' Filtro Un Consumidor
@@ -214,8 +214,7 @@ Partial Public Class Frm_Operacao_Os
 
         ' The table name is derived from the grid's Name, so sender must be a control whose name
         ' Get_Table_Name knows.
-        Dim vstrTabela As String = sender.Name.ToString
-        vNome_Tabela = Clas_Pad_Pesq.Get_Table_Name(vstrTabela)
+        vNome_Tabela = Clas_Pad_Pesq.Get_Table_Name(sender.Name)
         vSQL = ""
 
         Dim rs As New Recordset

@@ -175,11 +175,10 @@ Public Class Frm_Operacao_Os_Comercial
                     ' its selected key is above zero. Otherwise the grid is filled with an empty
                     ' filter.
                     If Convert.ToInt64(Falcon_Dic.Mod_Principal.GetKey_ComboBoxFilter(Cbx_Vw_Un_Consumidor_Sit_Pos_Vip)) > 0 Then
-                        Dim strTemp As String = "`"
                         ' The column name is wrapped in backticks and the trimmed text is quoted
                         ' after Set_String_MySql. For example, a text of " 123 " gives "`col` =
                         ' '123' ", with a trailing space.
-                        istr_Where = strTemp & Falcon_Dic.Mod_Principal.GetColumnName_ComboBoxFilter(Cbx_Vw_Un_Consumidor_Sit_Pos_Vip) & "` = '" & Falcon_Sup.Clas_Main.Set_String_MySql(Me.Txt_Criterio_Pesquisa.Text.Trim, False) & "' "
+                        istr_Where = "`" & Falcon_Dic.Mod_Principal.GetColumnName_ComboBoxFilter(Cbx_Vw_Un_Consumidor_Sit_Pos_Vip) & "` = '" & Falcon_Sup.Clas_Main.Set_String_MySql(Me.Txt_Criterio_Pesquisa.Text.Trim, False) & "' "
                     End If
                 End If
             End If
@@ -190,7 +189,7 @@ Public Class Frm_Operacao_Os_Comercial
             Dwg_Un_Consumidor.AutoResizeColumns(System.Windows.Forms.DataGridViewAutoSizeColumnsMode.DisplayedCells)
 
         Catch ex As Exception
-            MsgBox("erro " & ex.Message.ToString)
+            MsgBox("erro " & ex.Message)
         End Try
 
     End Sub
